@@ -147,6 +147,7 @@ Partial Public Class Form1
     ''' if enabled, the automatic update countdown.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        UpgradeMySetings()
         LsbMusic.SelectedIndex = 0
         Form2.LsbUpdate.SelectedIndex = 0
         ' Import is enabled only when extracted .hca files are present in the awb folder.
