@@ -28,7 +28,7 @@ Public MustInherit Class Ui
     ''' </summary>
     Protected Sub Serve(ByVal folder As String)
         server = Global.Server.Server.Start(0, folder)
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(server.LocalEndpoint, IPEndPoint).Port)
+        ProxyTo(server)
     End Sub
 
     ''' <summary>
@@ -47,8 +47,12 @@ Public MustInherit Class Ui
     Private Sub Offline()
         Dim unused As New Sockets.TcpListener(IPAddress.Loopback, 0)
         unused.Start()
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(unused.LocalEndpoint, IPEndPoint).Port)
+        ProxyTo(unused)
         unused.Stop()
+    End Sub
+
+    Private Shared Sub ProxyTo(ByVal listener As Sockets.TcpListener)
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port)
     End Sub
 
     ''' <summary>
