@@ -21,11 +21,15 @@ Public Class Form2
     Dim addres As String = "http://updates.example/raw.php?i=version"
     Dim client As New System.Net.WebClient
     ''' <summary>
+    ''' Set by setting once the record is in settings.dat; Save shows Success only then.
+    ''' </summary>
+    Dim recordWritten As Boolean
+    ''' <summary>
     ''' Opens the path currently shown in TxtSelect, seeks to FileOffset and writes the bytes of
     ''' NewValue one after another in place, so the file only grows if the write runs past its end.
     ''' The BinaryReader is used only for its BaseStream. Any exception, such as a missing file or
-    ''' one locked by another process, is swallowed and nothing reports it; a failure partway
-    ''' through can leave only some bytes written.
+    ''' one locked by another process, puts its message on the main form's status label; a failure
+    ''' partway through can leave only some bytes written.
     ''' </summary>
     Private Sub Patch(ByVal TargetFile As String, ByVal FileOffset As Long, ByVal NewValue As Byte())
         Try
@@ -40,15 +44,17 @@ Public Class Form2
             Next
 
             BR.Close()
-        Catch
+        Catch ex As Exception
+            Form1.LblStats.Text = ex.Message
         End Try
 
     End Sub
     ''' <summary>
     ''' Same in-place write loop as Patch, but it always opens settings.dat under myDocuments.
     ''' FileMode.Open needs the file to exist already; if it does not, or it cannot be opened, the
-    ''' exception is swallowed and nothing is written. Save passes the offset "0", which converts to
-    ''' 0, so the 25 bytes replace the first 25 bytes of the file and the rest of the file is kept.
+    ''' exception's message goes to the status label and nothing is written. Save passes the offset
+    ''' "0", which converts to 0, so the 25 bytes replace the first 25 bytes of the file and the rest
+    ''' of the file is kept.
     ''' </summary>
     Private Sub setting(ByVal TargetFile As String, ByVal FileOffset As Long, ByVal NewValue As Byte())
         Try
@@ -63,7 +69,9 @@ Public Class Form2
             Next
 
             BR.Close()
-        Catch
+            recordWritten = True
+        Catch ex As Exception
+            Form1.LblStats.Text = ex.Message
         End Try
 
     End Sub
@@ -113,11 +121,10 @@ Public Class Form2
             CbkFirst.Enabled = True
         End If
         RbtLow.Select()
-        ' The relative path is resolved against the current working directory, unlike the click
-        ' sound, which uses StartupPath. Each line becomes one item, and its index is what Save
-        ' maps to bytes, so every index from 0 to 7 writes only if the file lists at least eight
-        ' lines in the order Save expects.
-        CmbRes.Items.AddRange(File.ReadAllLines("Data\PES 2016 Selector Tool\Config\Resolution.ini"))
+        ' Like the click sound, the path is built from StartupPath. Each line becomes one item,
+        ' and its index is what Save maps to bytes, so every index from 0 to 7 writes only if the
+        ' file lists at least eight lines in the order Save expects.
+        CmbRes.Items.AddRange(File.ReadAllLines(Application.StartupPath + "\Data\PES 2016 Selector Tool\Config\Resolution.ini"))
         Label1.Select()
         ' Assigning SelectedItem picks the matching "On" or "Off" entry; a value that matches no
         ' item, as on first run, leaves the index at -1, and the matching checkbox below then
@@ -226,16 +233,16 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' CheckedChanged fires on uncheck as well as check, so this hides the resolution list whenever
+    ''' CheckedChanged fires on uncheck as well as check, so this shows the resolution list whenever
     ''' Low's state changes in either direction.
     ''' </summary>
     Private Sub RbtLow_CheckedChanged(sender As Object, e As EventArgs) Handles RbtLow.CheckedChanged
-        CmbRes.Visible = False
+        CmbRes.Visible = True
     End Sub
 
     ''' <summary>
-    ''' Medium and High show the resolution list; its selected index is read by Save for every
-    ''' quality level, including Low.
+    ''' Medium and High show the resolution list too; its selected index is read by Save for every
+    ''' quality level.
     ''' </summary>
     Private Sub RbtMed_CheckedChanged(sender As Object, e As EventArgs) Handles RbtMed.CheckedChanged
         CmbRes.Visible = True
@@ -316,9 +323,10 @@ Public Class Form2
                 Timer1.Start()
                 FormMsgBox2.Show()
             Else
+                Timer1.Stop()
             End If
 
-            ' Only the supported size stops the marquee.
+            ' The supported size stops the marquee too.
             If TxtSize.Text = 42373120 Then
                 Timer1.Stop()
             Else
@@ -367,6 +375,7 @@ Public Class Form2
     ''' </summary>
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
         My.Computer.Audio.Play(Application.StartupPath + "\Data\PES 2016 Selector Tool\Config\Click.wav", AudioPlayMode.Background)
+        recordWritten = False
 
         ' These warnings do not stop the method; with no quality or no network option checked, no
         ' branch below matches and nothing is written.
@@ -388,7 +397,7 @@ Public Class Form2
         If RbtNetOn.Checked = True Then
             If RbtHigh.Checked = True Then
                 ' An index outside 0–7, including -1 when no resolution is selected, writes
-                ' nothing, yet the status label below still shows Success.
+                ' nothing, and the status label below then does not show Success.
                 If CmbRes.SelectedIndex = 0 Then
                     setting(myDocuments + "settings.dat", "0", New Byte() {087, 069, 067, 070, 103, 000, 000, 000, 033, 000, 000, 000, 128, 002, 000, 000, 224, 001, 000, 000, 001, 000, 000, 000, 002})
                 ElseIf CmbRes.SelectedIndex = 1 Then
@@ -407,9 +416,8 @@ Public Class Form2
                     setting(myDocuments + "settings.dat", "0", New Byte() {087, 069, 067, 070, 103, 000, 000, 000, 033, 000, 000, 000, 086, 005, 000, 000, 000, 003, 000, 000, 001, 000, 000, 000, 002})
                 Else
                 End If
-                ' Success is shown once setting returns, whether or not it wrote anything, because
-                ' setting hides its exceptions.
-                Form1.LblStats.Text = "Success"
+                ' Success is shown only when setting wrote the record.
+                If recordWritten Then Form1.LblStats.Text = "Success"
             Else
             End If
             If RbtMed.Checked = True Then
@@ -431,7 +439,7 @@ Public Class Form2
                     setting(myDocuments + "settings.dat", "0", New Byte() {087, 069, 067, 070, 103, 000, 000, 000, 033, 000, 000, 000, 086, 005, 000, 000, 000, 003, 000, 000, 001, 000, 000, 000, 001})
                 Else
                 End If
-                Form1.LblStats.Text = "Success"
+                If recordWritten Then Form1.LblStats.Text = "Success"
             Else
             End If
             If RbtLow.Checked = True Then
@@ -453,7 +461,7 @@ Public Class Form2
                     setting(myDocuments + "settings.dat", "0", New Byte() {087, 069, 067, 070, 103, 000, 000, 000, 033, 000, 000, 000, 086, 005, 000, 000, 000, 003, 000, 000, 001, 000, 000, 000, 000})
                 Else
                 End If
-                Form1.LblStats.Text = "Success"
+                If recordWritten Then Form1.LblStats.Text = "Success"
             Else
             End If
 
@@ -480,7 +488,7 @@ Public Class Form2
                     setting(myDocuments + "settings.dat", "0", New Byte() {087, 069, 067, 070, 103, 000, 000, 000, 001, 000, 000, 000, 086, 005, 000, 000, 000, 003, 000, 000, 001, 000, 000, 000, 002})
                 Else
                 End If
-                Form1.LblStats.Text = "Success"
+                If recordWritten Then Form1.LblStats.Text = "Success"
             Else
             End If
             If RbtMed.Checked = True Then
@@ -502,7 +510,7 @@ Public Class Form2
                     setting(myDocuments + "settings.dat", "0", New Byte() {087, 069, 067, 070, 103, 000, 000, 000, 001, 000, 000, 000, 086, 005, 000, 000, 000, 003, 000, 000, 001, 000, 000, 000, 001})
                 Else
                 End If
-                Form1.LblStats.Text = "Success"
+                If recordWritten Then Form1.LblStats.Text = "Success"
             Else
             End If
             If RbtLow.Checked = True Then
@@ -524,7 +532,7 @@ Public Class Form2
                     setting(myDocuments + "settings.dat", "0", New Byte() {087, 069, 067, 070, 103, 000, 000, 000, 001, 000, 000, 000, 086, 005, 000, 000, 000, 003, 000, 000, 001, 000, 000, 000, 000})
                 Else
                 End If
-                Form1.LblStats.Text = "Success"
+                If recordWritten Then Form1.LblStats.Text = "Success"
             Else
             End If
 

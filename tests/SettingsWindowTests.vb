@@ -23,6 +23,7 @@ Public Class SettingsWindowTests
         settings.Show()
         If networkOn Then settings.RbtNetOn.Checked = True Else settings.RbtNetOff.Checked = True
         settings.GroupPanel2.Controls.OfType(Of DevComponents.DotNetBar.Controls.CheckBoxX)().Single(Function(box) box.Text = quality).Checked = True
+        Assert.True(settings.CmbRes.Visible)
         settings.CmbRes.SelectedIndex = resolution
         settings.BtnSave.PerformClick()
 
@@ -34,7 +35,7 @@ Public Class SettingsWindowTests
     End Sub
 
     <Fact>
-    Public Sub SaveWithoutQualityOrNetworkWarnsAndWritesNothing()
+    Public Sub SaveWithoutQualityNetworkOrResolutionWritesNothingAndClaimsNoSuccess()
         Dim settings As Tool.Form2 = Forms.Form2
         settings.Show()
         settings.RbtNetOn.Checked = True
@@ -47,6 +48,11 @@ Public Class SettingsWindowTests
         settings.RbtHigh.Checked = True
         settings.BtnSave.PerformClick()
         Assert.True(Shown(Of Tool.FormMsgBox9)())
+
+        settings.RbtNetOn.Checked = True
+        settings.CmbRes.SelectedIndex = -1
+        settings.BtnSave.PerformClick()
+        Assert.NotEqual("Success", Forms.Form1.LblStats.Text)
         Assert.All(File.ReadAllBytes(settingsDat), Sub(unchanged) Assert.Equal(&HEE, unchanged))
     End Sub
 
@@ -77,6 +83,31 @@ Public Class SettingsWindowTests
         settings.CbkFirst.Checked = True
         settings.BtnSave.PerformClick()
         Assert.Equal(other, File.ReadAllBytes(otherExe))
+    End Sub
+
+    <Fact>
+    Public Sub SaveReportsAFileItCouldNotWrite()
+        File.Delete(settingsDat)
+        Dim settings As Tool.Form2 = Forms.Form2
+        settings.Show()
+        settings.RbtNetOn.Checked = True
+        settings.RbtHigh.Checked = True
+        settings.BtnSave.PerformClick()
+        Assert.False(File.Exists(settingsDat))
+        Assert.Contains("settings.dat", Forms.Form1.LblStats.Text)
+        settings.Close()
+
+        File.WriteAllBytes(settingsDat, New Byte(24) {})
+        Dim movedExe As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName(), "PES2016.exe")
+        Tool.My.Settings.Location = movedExe
+        Tool.My.Settings.Size = CStr(Supported)
+        settings = Forms.Form2
+        settings.Show()
+        settings.RbtNetOn.Checked = True
+        settings.RbtHigh.Checked = True
+        settings.BtnSave.PerformClick()
+        Assert.Equal(87, File.ReadAllBytes(settingsDat)(0))
+        Assert.Contains("PES2016.exe", Forms.Form1.LblStats.Text)
     End Sub
 
     <Fact>
