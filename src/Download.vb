@@ -6,11 +6,11 @@ Public Class Download
         Label1.Select()
         ' Both checks run, and the later one overwrites the earlier, so when both folders are
         ' missing the v1.0 message is shown.
-        If Directory.Exists("Data\PES 2016 Selector Tool\Button\Xbox") = False Then
+        If Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Button\Xbox") = False Then
             Label1.Text = "You Have Not Installed v2.0 "
         End If
 
-        If Directory.Exists("Data\PES 2016 Selector Tool\Corner Flag\Bundesliga") = False Then
+        If Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Corner Flag\Bundesliga") = False Then
             Label1.Text = "You Have Not Installed v1.0 "
         End If
     End Sub

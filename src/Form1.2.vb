@@ -73,9 +73,9 @@ Partial Public Class Form1
 
         ' here we pull the external version via a webrequest
         responseReader = New StreamReader(WebRequest.Create(remoteURL).GetResponse.GetResponseStream)
-        Do
+        Do Until responseReader.EndOfStream
             responseText.Append(responseReader.ReadLine())
-        Loop While responseReader.ReadLine IsNot Nothing
+        Loop
         responseReader.Close()
         ' Each branch downloads the remote text again rather than reusing what was read above.
         If webclient.DownloadString("http://pastebin.com/raw.php?i=pmEiZDfX") <> LblUpdate.Text Then
@@ -119,7 +119,7 @@ Partial Public Class Form1
         My.Settings.Save()
         ' The second argument opens the file in append mode, so each close adds the current
         ' LsbReplace items after whatever the file already holds.
-        Using objWriter As New System.IO.StreamWriter("Data\PES 2016 Selector Tool\Config\Playlist.txt", True)
+        Using objWriter As New System.IO.StreamWriter(Application.StartupPath & "\Data\PES 2016 Selector Tool\Config\Playlist.txt", True)
             For Each item As String In LsbReplace.Items
                 objWriter.WriteLine(item)
             Next
@@ -151,15 +151,15 @@ Partial Public Class Form1
         LsbMusic.SelectedIndex = 0
         Form2.LsbUpdate.SelectedIndex = 0
         ' Import is enabled only when extracted .hca files are present in the awb folder.
-        Dim awb1 As Boolean = Directory.Exists("Data\PES 2016 Selector Tool\Tool\CPK\common\menu\awb\")
+        Dim awb1 As Boolean = Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common\menu\awb\")
         If (awb1 = True) Then
-            Dim fileEntries As String() = Directory.GetFiles("Data\PES 2016 Selector Tool\Tool\CPK\common\menu\awb\", "*.hca")
+            Dim fileEntries As String() = Directory.GetFiles(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common\menu\awb\", "*.hca")
             BtnImport.Enabled = fileEntries.Count > 0
         End If
         ' These checks keep the steps in order. If the extracted common folder exists, Extract is
         ' disabled. If Extract is still enabled because the folder is missing, Convert, Import and
         ' Create are disabled until extraction has run.
-        Dim awb As Boolean = Directory.Exists("Data\PES 2016 Selector Tool\Tool\CPK\common")
+        Dim awb As Boolean = Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common")
         If (awb = True) Then
             BtnExtract.Enabled = False
         End If
@@ -172,9 +172,9 @@ Partial Public Class Form1
         ' location measured from that control.
         LblVersi.Parent = PctHome
         LblVersi.ForeColor = Color.WhiteSmoke
-        LblVersi.Text = "Version " & GetFileVersionInfo("PES 2016 Selector Tool.exe").ToString
+        LblVersi.Text = "Version " & GetFileVersionInfo(Application.StartupPath & "\PES 2016 Selector Tool.exe").ToString
         ' LblUpdate keeps the bare version string that CheckUpdate compares with the remote text.
-        LblUpdate.Text = GetFileVersionInfo("PES 2016 Selector Tool.exe").ToString
+        LblUpdate.Text = GetFileVersionInfo(Application.StartupPath & "\PES 2016 Selector Tool.exe").ToString
         RbtNormal.Parent = PctLogo
         Rbt3D.Parent = PctLogo
         RbtGlossy.Parent = PctLogo
@@ -225,6 +225,7 @@ Partial Public Class Form1
         If IsConnectionAvailable() = True Then
             Dim reader As New StreamReader(client.OpenRead(addres))
             TxtRun.Text = reader.ReadToEnd
+            reader.Close()
             TmrRun.Start()
         Else
             'make nothing 
@@ -263,16 +264,16 @@ Partial Public Class Form1
         ' The logo previews load entries 0 and 3 of pictures from the Preview folder of the
         ' checked style. Image.FromFile throws if a file is missing.
         If Rbt3D.Checked Then
-            PctLogo1.Image = Image.FromFile("Data/PES 2016 Selector Tool/Logo/3D/Preview/" & pictures(0))
-            PctLogo2.Image = Image.FromFile("Data/PES 2016 Selector Tool/Logo/3D/Preview/" & pictures(3))
+            PctLogo1.Image = Image.FromFile(Application.StartupPath & "/Data/PES 2016 Selector Tool/Logo/3D/Preview/" & pictures(0))
+            PctLogo2.Image = Image.FromFile(Application.StartupPath & "/Data/PES 2016 Selector Tool/Logo/3D/Preview/" & pictures(3))
         End If
         If RbtGlossy.Checked Then
-            PctLogo1.Image = Image.FromFile("Data/PES 2016 Selector Tool/Logo/Glossy/Preview/" & pictures(0))
-            PctLogo2.Image = Image.FromFile("Data/PES 2016 Selector Tool/Logo/Glossy/Preview/" & pictures(3))
+            PctLogo1.Image = Image.FromFile(Application.StartupPath & "/Data/PES 2016 Selector Tool/Logo/Glossy/Preview/" & pictures(0))
+            PctLogo2.Image = Image.FromFile(Application.StartupPath & "/Data/PES 2016 Selector Tool/Logo/Glossy/Preview/" & pictures(3))
         End If
         If RbtNormal.Checked Then
-            PctLogo1.Image = Image.FromFile("Data/PES 2016 Selector Tool/Logo/Normal/Preview/" & pictures(0))
-            PctLogo2.Image = Image.FromFile("Data/PES 2016 Selector Tool/Logo/Normal/Preview/" & pictures(3))
+            PctLogo1.Image = Image.FromFile(Application.StartupPath & "/Data/PES 2016 Selector Tool/Logo/Normal/Preview/" & pictures(0))
+            PctLogo2.Image = Image.FromFile(Application.StartupPath & "/Data/PES 2016 Selector Tool/Logo/Normal/Preview/" & pictures(3))
         End If
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
@@ -388,12 +389,11 @@ Partial Public Class Form1
         Download.Show()
     End Sub
     ''' <summary>
-    ''' "Settings.exe" is a relative name, so it is resolved against the current working directory,
-    ''' not StartupPath.
+    ''' Settings.exe is started from StartupPath, so it does not depend on the current directory.
     ''' </summary>
     Private Sub BtnSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSetting.Click
         My.Computer.Audio.Play(Application.StartupPath & "\Data\PES 2016 Selector Tool\Config\Click.wav", AudioPlayMode.Background)
-        Process.Start("Settings.exe")
+        Process.Start(Application.StartupPath & "\Settings.exe")
     End Sub
     ''' <summary>
     ''' Opening an http or https address through Process.Start hands it to the system's default

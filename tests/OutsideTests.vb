@@ -7,14 +7,14 @@ Imports Tool = PES_2016_Selector_Tool
 Public Class OutsideTests
     Inherits Ui
 
-    Private Const StartedLog As String = "started.log"
+    Private ReadOnly StartedLog As String = Path.GetFullPath("started.log")
     Private Const VersionAddress As String = "pastebin.com/raw.php_i=pmEiZDfX"
 
     Public Sub New()
         File.Delete(StartedLog)
     End Sub
 
-    Private Shared Function Started(ByVal program As String) As Boolean
+    Private Function Started(ByVal program As String) As Boolean
         Return File.Exists(StartedLog) AndAlso File.ReadAllText(StartedLog).Contains(program & " started")
     End Function
 
@@ -40,6 +40,24 @@ Public Class OutsideTests
         Forms.Form1.Show()
         Forms.Form1.BtnSetting.PerformClick()
         Assert.True(WaitFor(Function() Started("Settings.exe")))
+    End Sub
+
+    <Fact>
+    Public Sub StartedFromAnotherFolderItFindsItsOwnFiles()
+        Dim folder As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Try
+            Dim main As Tool.Form1 = Forms.Form1
+            main.Show()
+            main.OptionsToolStripMenuItem1.PerformClick()
+            Assert.Equal(8, Forms.Form2.CmbRes.Items.Count)
+            main.BtnSetting.PerformClick()
+            Assert.True(WaitFor(Function() Started("Settings.exe")))
+            main.ExitToolStripMenuItem.PerformClick()
+            Assert.True(main.IsDisposed)
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
     End Sub
 
     <Fact>
