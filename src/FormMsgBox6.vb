@@ -22,7 +22,7 @@ Public Class FormMsgBox6
             TextBox1.Text = "Title Has Not Filled"
         ElseIf Form1.txtartist.Text = "" Then
             TextBox1.Text = "Artist Has Not Filled"
-        ElseIf Form1.LsbReplace.SelectedIndex > Form1.LsbReplace.ItemHeight Then
+        ElseIf Form1.LsbReplace.SelectedIndex >= Form1.LsbReplace.Items.Count Then
             TextBox1.Text = "Playlist Not Available"
         ElseIf Form1.lsbfile.SelectedItems.Count > 1 Then
             TextBox1.Text = "Select Only One Song"
