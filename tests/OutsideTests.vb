@@ -7,15 +7,15 @@ Imports Tool = PES_2016_Selector_Tool
 Public Class OutsideTests
     Inherits Ui
 
-    Private ReadOnly StartedLog As String = Path.GetFullPath("started.log")
+    Private ReadOnly startedLog As String = Path.GetFullPath("started.log")
     Private Const VersionAddress As String = "pastebin.com/raw.php_i=pmEiZDfX"
 
     Public Sub New()
-        File.Delete(StartedLog)
+        File.Delete(startedLog)
     End Sub
 
     Private Function Started(ByVal program As String) As Boolean
-        Return File.Exists(StartedLog) AndAlso File.ReadAllText(StartedLog).Contains(program & " started")
+        Return File.Exists(startedLog) AndAlso File.ReadAllText(startedLog).Contains(program & " started")
     End Function
 
     <Fact>
@@ -26,7 +26,7 @@ Public Class OutsideTests
         Assert.True(WaitFor(Function() Started("PES2016.exe")))
         Assert.True(main.Visible)
 
-        File.Delete(StartedLog)
+        File.Delete(startedLog)
         Forms.Form2.Show()
         Forms.Form2.CbkClose.Checked = True
         Forms.Form2.Close()
