@@ -106,8 +106,8 @@ Partial Public Class Form1
         My.Settings.Line = LsbLine.SelectedItem
         My.Settings.FK = LsbFK.SelectedItem
         My.Settings.Ball = LsbBall.SelectedItem
-        My.Settings.Replay = a
-        My.Settings.Replay = b
+        My.Settings.Replay = shownReplay
+        My.Settings.Replay = activeReplay
         My.Settings.URL = txturl.Text
         ' The list items are copied into a String array and then into a new StringCollection,
         ' because that is the type the MusicPath setting stores. This replaces the old collection
@@ -204,8 +204,8 @@ Partial Public Class Form1
         LsbLine.SelectedItem = My.Settings.Line
         LsbBall.SelectedItem = My.Settings.Ball
         LsbFK.SelectedItem = My.Settings.FK
-        a = My.Settings.Replay
-        b = My.Settings.Replay
+        shownReplay = My.Settings.Replay
+        activeReplay = My.Settings.Replay
         txturl.Text = My.Settings.URL
         ' On the first run, the saved URL is replaced by the bundled music file. The flag is saved
         ' at once, so this happens only once.
@@ -223,7 +223,7 @@ Partial Public Class Form1
         ' When online, the whole news text is read into TxtRun, and TmrRun then scrolls it with
         ' MarqueeLeft.
         If IsConnectionAvailable() = True Then
-            Dim reader As New StreamReader(client.OpenRead(addres))
+            Dim reader As New StreamReader(client.OpenRead(newsAddress))
             TxtRun.Text = reader.ReadToEnd
             reader.Close()
             TmrRun.Start()
@@ -240,7 +240,7 @@ Partial Public Class Form1
 
             End If
         End If
-        BtnSaveReplay.Text = replay(b) & ":  Active"
+        BtnSaveReplay.Text = replay(activeReplay) & ":  Active"
         BtnSaveReplay.Enabled = False
         ' The saved list indexes set the matching radio buttons, and index 0 of the music list
         ' turns the music switch on, which starts playback through SwitchButton1_ValueChanged.
@@ -368,7 +368,7 @@ Partial Public Class Form1
     ''' parses as an absolute http or https URI, so text with any other scheme is never passed to
     ''' Process.Start.
     ''' </summary>
-    Private Sub textbox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtRun.Click
+    Private Sub TxtRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtRun.Click
         Dim web As New WebClient()
         If IsConnectionAvailable() = True Then
             Dim link As String = web.DownloadString("http://pastebin.com/raw.php?i=Ti9xH5dX")
@@ -384,7 +384,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' The timer stops itself on its first tick, so each start shows the Download form only once.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrDownload.Tick
+    Private Sub TmrDownload_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrDownload.Tick
         TmrDownload.Stop()
         Download.Show()
     End Sub

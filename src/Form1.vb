@@ -20,11 +20,11 @@ Partial Public Class Form1
     ''' </summary>
     Dim replay() As String = {"Bundesliga", "Canal+ HD", "Default", "EA Sport", "ESPN", "Liga BBVA", "Ligue 1", "No Replay Logo", "Premier League", "Serie A"}
     ''' <summary>
-    ''' A class-level Dim declares a Private field, so a has the same access as b, which is declared
-    ''' with Private. Both start at 0.
+    ''' A class-level Dim declares a Private field, so shownReplay has the same access as
+    ''' activeReplay, which is declared with Private. Both start at 0.
     ''' </summary>
-    Dim a As Integer = 0
-    Private b As Integer = 0
+    Dim shownReplay As Integer = 0
+    Private activeReplay As Integer = 0
     ''' <summary>
     ''' There are fifteen image file names, and each number is one more than its array index: index
     ''' 0 is "1.png" and index 14 is "15.png". The valid indices run from 0 to 14.
@@ -49,12 +49,10 @@ Partial Public Class Form1
     ''' </summary>
     Dim webclient As New WebClient
     ''' <summary>
-    ''' The two address strings have names that differ only in the final letter, address and addres.
-    ''' Check that an edit goes to the intended one, because a mix-up still compiles without
-    ''' complaint.
+    ''' The version address, and the news address whose text Load puts in the scrolling news line.
     ''' </summary>
-    Dim address As String = "http://updates.example/raw/version"
-    Dim addres As String = "http://updates.example/raw/download"
+    Dim versionAddress As String = "http://updates.example/raw/version"
+    Dim newsAddress As String = "http://updates.example/raw/download"
     ''' <summary>
     ''' This second WebClient is independent of webclient. Neither one's busy state, headers or
     ''' events affect the other.

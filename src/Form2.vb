@@ -18,7 +18,7 @@ Public Class Form2
     ''' </summary>
     Dim myDocuments As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Konami\Pro Evolution Soccer 2016\"
     Dim webclient As New System.Net.WebClient
-    Dim addres As String = "http://updates.example/raw.php?i=version"
+    Dim versionAddress As String = "http://updates.example/raw.php?i=version"
     Dim client As New System.Net.WebClient
     ''' <summary>
     ''' Set by setting once the record is in settings.dat; Save shows Success only then.
@@ -301,7 +301,7 @@ Public Class Form2
     ''' Lets the user pick the executable, then classifies it by exact byte length into rejected,
     ''' supported for patching, or other.
     ''' </summary>
-    Private Sub ButtonX1_Click_1(sender As Object, e As EventArgs) Handles ButtonX1.Click
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
         My.Computer.Audio.Play(Application.StartupPath + "\Data\PES 2016 Selector Tool\Config\Click.wav", AudioPlayMode.Background)
         Dim BrowseDialog As New OpenFileDialog
         BrowseDialog.Filter = "PES2016 *.exe |*.exe"

@@ -23,7 +23,7 @@ Public Class FromMsgBox1
         My.Settings.DPUpdate = RbtDPU.Checked
         My.Settings.Save()
     End Sub
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FromMsgBox1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The values saved on closing are read back here, so the dialog reopens with the last
         ' choice.
         Label1.Select()
