@@ -151,16 +151,14 @@ Partial Public Class Form1
         LsbMusic.SelectedIndex = 0
         Form2.LsbUpdate.SelectedIndex = 0
         ' Import is enabled only when extracted .hca files are present in the awb folder.
-        Dim awb1 As Boolean = Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common\menu\awb\")
-        If (awb1 = True) Then
+        If Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common\menu\awb\") Then
             Dim fileEntries As String() = Directory.GetFiles(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common\menu\awb\", "*.hca")
             BtnImport.Enabled = fileEntries.Count > 0
         End If
         ' These checks keep the steps in order. If the extracted common folder exists, Extract is
         ' disabled. If Extract is still enabled because the folder is missing, Convert, Import and
         ' Create are disabled until extraction has run.
-        Dim awb As Boolean = Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common")
-        If (awb = True) Then
+        If Directory.Exists(Application.StartupPath & "\Data\PES 2016 Selector Tool\Tool\CPK\common") Then
             BtnExtract.Enabled = False
         End If
         If (BtnExtract.Enabled = True) Then

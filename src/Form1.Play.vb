@@ -14,10 +14,10 @@ Partial Public Class Form1
         ' Index 0 starts the game and closes the launcher, index 1 starts it and keeps the
         ' launcher open, and any other index starts nothing.
         If Form2.LsbClose.SelectedIndex = 0 Then
-            Process.Start(Application.StartupPath + "\\PES2016.exe")
+            Process.Start(Application.StartupPath + "\PES2016.exe")
             Me.Close()
         ElseIf Form2.LsbClose.SelectedIndex = 1 Then
-            Process.Start(Application.StartupPath + "\\PES2016.exe")
+            Process.Start(Application.StartupPath + "\PES2016.exe")
         End If
     End Sub
 

@@ -36,7 +36,7 @@ Public Class FormMsgBox6
     ''' form's status label and input controls are restored first.
     ''' </summary>
     Private Sub BtnRemRev_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRemRev.Click
-        My.Computer.Audio.Play(System.Windows.Forms.Application.StartupPath & ("\Data\PES 2016 Selector Tool\Config\Click.wav"), AudioPlayMode.Background)
+        My.Computer.Audio.Play(System.Windows.Forms.Application.StartupPath & "\Data\PES 2016 Selector Tool\Config\Click.wav", AudioPlayMode.Background)
         Form1.LblStats.Text = "Copyright © 2015 Brent Halvorsen™   "
         Form1.BtnConvert.Enabled = True
         Form1.lsbfile.Enabled = True

@@ -9,7 +9,7 @@ Public Class FormMsgBox7
     Private Sub BtnRemRev_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnRemRev.Click
         ' Background mode starts the click sound and returns at once, so Close runs without
         ' waiting for it to finish.
-        My.Computer.Audio.Play(System.Windows.Forms.Application.StartupPath & ("\Data\PES 2016 Selector Tool\Config\Click.wav"), AudioPlayMode.Background)
+        My.Computer.Audio.Play(System.Windows.Forms.Application.StartupPath & "\Data\PES 2016 Selector Tool\Config\Click.wav", AudioPlayMode.Background)
 
         Me.Close()
     End Sub
