@@ -86,9 +86,9 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Function GetFileVersionInfo(ByVal filename As String) As Version
+    Private Function GetFileVersion(ByVal filename As String) As Version
         Return Version.Parse(FileVersionInfo.GetVersionInfo(filename).FileVersion)
-    End Function 'GetFileVersionInfo
+    End Function 'GetFileVersion
     ''' <summary>
     ''' Saves the current selections so Load can restore them next session.
     ''' </summary>
@@ -170,9 +170,9 @@ Partial Public Class Form1
         ' location measured from that control.
         LblVersi.Parent = PctHome
         LblVersi.ForeColor = Color.WhiteSmoke
-        LblVersi.Text = "Version " & GetFileVersionInfo(Application.StartupPath & "\PES 2016 Selector Tool.exe").ToString
+        LblVersi.Text = "Version " & GetFileVersion(Application.StartupPath & "\PES 2016 Selector Tool.exe").ToString
         ' LblUpdate keeps the bare version string that CheckUpdate compares with the remote text.
-        LblUpdate.Text = GetFileVersionInfo(Application.StartupPath & "\PES 2016 Selector Tool.exe").ToString
+        LblUpdate.Text = GetFileVersion(Application.StartupPath & "\PES 2016 Selector Tool.exe").ToString
         RbtNormal.Parent = PctLogo
         Rbt3D.Parent = PctLogo
         RbtGlossy.Parent = PctLogo
